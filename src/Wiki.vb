@@ -1,0 +1,3 @@
+Public Class Wiki
+
+End Class
