@@ -34,8 +34,8 @@ Public Class Form1
         ' will not equal the literals in ComboBox1_SelectedIndexChanged.
         Dim sr As New System.IO.StreamReader("Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
 
-        ' The file must hold at least 39 lines. Any lines past the 39th are ignored.
-        For i As Integer = 1 To 39
+        ' The file must hold at least 38 lines. Any lines past the 38th are ignored.
+        For i As Integer = 1 To 38
             ComboBox1.Items.Add(sr.ReadLine)
         Next
         sr.Close()

@@ -23,9 +23,9 @@ Public Class Form2
             ' The relative path resolves against the current directory, not aPath; code page 1251
             ' is needed to read the Cyrillic names correctly.
             Dim all As New System.IO.StreamReader("Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
-            ' Exactly 24 lines are read, so the file needs at least that many, and any further
+            ' Exactly 38 lines are read, so the file needs at least that many, and any further
             ' lines are not listed.
-            For i As Integer = 1 To 24
+            For i As Integer = 1 To 38
                 ComboBox1.Items.Add(all.ReadLine)
             Next
             all.Close()
