@@ -29,10 +29,9 @@ Public Class Form1
             Exit Sub
         End If
 
-        ' This relative path resolves against the current working directory, while the page paths
-        ' below are built from aPath. Code page 1251 must match the file's encoding, or the names
-        ' will not equal the literals in ComboBox1_SelectedIndexChanged.
-        Dim sr As New System.IO.StreamReader("Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
+        ' The list is read from aPath, like the page paths below. Code page 1251 must match the
+        ' file's encoding, or the names will not equal the literals in ComboBox1_SelectedIndexChanged.
+        Dim sr As New System.IO.StreamReader(aPath & "\Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
 
         ' The file must hold at least 38 lines. Any lines past the 38th are ignored.
         For i As Integer = 1 To 38

@@ -6,6 +6,10 @@ Public Class Form2
     ''' </summary>
     Dim fas As Boolean
     ''' <summary>
+    ''' The page that WebBrowser1 was last sent to.
+    ''' </summary>
+    Dim shownURL As String
+    ''' <summary>
     ''' Timer1 stays off until Button1 is clicked; the 1 ms interval asks for ticks as fast as the
     ''' Windows Forms timer allows.
     ''' </summary>
@@ -20,9 +24,9 @@ Public Class Form2
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         If ComboBox1.Items.Count = 0 Then
-            ' The relative path resolves against the current directory, not aPath; code page 1251
-            ' is needed to read the Cyrillic names correctly.
-            Dim all As New System.IO.StreamReader("Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
+            ' The list lies beside the pages under aPath; code page 1251 is needed to read the
+            ' Cyrillic names correctly.
+            Dim all As New System.IO.StreamReader(aPath + "\Strani\all.txt", System.Text.Encoding.GetEncoding(1251))
             ' Exactly 38 lines are read, so the file needs at least that many, and any further
             ' lines are not listed.
             For i As Integer = 1 To 38
@@ -31,8 +35,12 @@ Public Class Form2
             all.Close()
         End If
         ' Me.Refresh in the selection handler repaints Panel1, which lands here to load the page
-        ' and set the heading.
-        WebBrowser1.Navigate(URL)
+        ' and set the heading. Resizing or uncovering the window repaints too, so the page is
+        ' loaded only when URL has changed.
+        If URL <> shownURL Then
+            shownURL = URL
+            WebBrowser1.Navigate(URL)
+        End If
         Label1.Text = NameOfCountry
     End Sub
 

@@ -1,9 +1,4 @@
 Public Class CountryTests
-    ''' <summary>aPath is read from the test host's folder here; it names the program's folder.</summary>
-    Public Sub New()
-        aPath = IO.Path.GetDirectoryName(New Uri(GetType(Global.ProjectForView.Form1).Assembly.CodeBase).LocalPath)
-    End Sub
-
     Private Shared Function PagePath(ByVal name As String) As String
         Return aPath & "\Strani\" & name.Substring(0, 1) & "\" & name & ".mhtml"
     End Function
@@ -60,11 +55,14 @@ Public Class CountryTests
                 Assert.True(PumpUntil(Function() form2.Label1.Text = "Вьетнам"))
                 Assert.Equal(PagePath("Вьетнам"), URL)
 
+                ' Mark the page loaded, as a browser engine would; a repaint must not load it again.
+                GetType(WebBrowserBase).GetField("documentReady", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form2.WebBrowser1, True)
                 form2.ComboBox1.Text = "Атлантида"
                 form2.Refresh()
                 Application.DoEvents()
                 Assert.Equal("Вьетнам", form2.Label1.Text)
                 Assert.Equal(PagePath("Вьетнам"), URL)
+                Assert.False(form2.WebBrowser1.IsBusy)
             End Sub)
     End Sub
 End Class

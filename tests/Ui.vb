@@ -11,9 +11,11 @@ Friend Module Ui
     ''' <summary>
     ''' Runs a test on a thread of its own, so that the program's default form instances (one set
     ''' per thread) start fresh. An exception that a form's handler throws while messages are
-    ''' pumped fails the test too.
+    ''' pumped fails the test too. aPath, read from the test host's folder here, names the
+    ''' program's folder.
     ''' </summary>
     Friend Sub OnNewThread(ByVal body As Action)
+        aPath = IO.Path.GetDirectoryName(New Uri(GetType(Global.ProjectForView.Form1).Assembly.CodeBase).LocalPath)
         Dim failure As Exception = Nothing
         Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = If(failure, e.Exception)
         Dim worker As New Threading.Thread(CType(
