@@ -1,22 +1,22 @@
 Public Class Form1
 
-    Dim fas As Boolean
+    Dim shrinking As Boolean
     ''' <summary>
-    ''' i holds the panel height for the next tick. Opening and closing share it, so reversing
+    ''' panelHeight is the height set on the next tick. Opening and closing share it, so reversing
     ''' mid-run continues from the current height.
     ''' </summary>
-    Dim i As Integer
+    Dim panelHeight As Integer
     Dim interval As Integer = 1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' fas = False means grow and True means shrink. When closing, Panel2 is hidden at once, so
-        ' the shrink steps run on a hidden panel.
+        ' shrinking = False means grow and True means shrink. When closing, Panel2 is hidden at once,
+        ' so the shrink steps run on a hidden panel.
         If Panel2.Visible = False Then
-            fas = False
+            shrinking = False
             Panel2.Visible = True
             Timer1.Enabled = True
         Else
-            fas = True
+            shrinking = True
             Panel2.Visible = False
             Timer1.Enabled = True
         End If
@@ -292,23 +292,24 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'Выпадание менюшы
-        If fas = False Then
-            Panel2.Height = i
-            ' i is an Integer, so i + 3.5 is rounded back with banker's rounding: 0 + 3.5 gives 4,
-            ' 4 + 3.5 gives 8, and so on. Each tick therefore moves 4 pixels, and i stays a
-            ' multiple of 4.
-            i = i + 3.5
-            ' The height is set before the step, so growth stops with Height at 88 and i at 92.
+        If shrinking = False Then
+            Panel2.Height = panelHeight
+            ' panelHeight is an Integer, so panelHeight + 3.5 is rounded back with banker's rounding:
+            ' 0 + 3.5 gives 4, 4 + 3.5 gives 8, and so on. Each tick therefore moves 4 pixels, and
+            ' panelHeight stays a multiple of 4.
+            panelHeight = panelHeight + 3.5
+            ' The height is set before the step, so growth stops with Height at 88 and panelHeight
+            ' at 92.
             ' The designer height of 93 is never reached.
-            If i >= 89 Then
+            If panelHeight >= 89 Then
                 Timer1.Enabled = False
             End If
-        ElseIf fas = True Then
-            Panel2.Height = i
-            ' From a multiple of 4, 4 - 3.5 rounds to 0, so closing ends with i exactly at 0 and
-            ' the next opening starts from zero.
-            i = i - 3.5
-            If i <= 0 Then
+        ElseIf shrinking = True Then
+            Panel2.Height = panelHeight
+            ' From a multiple of 4, 4 - 3.5 rounds to 0, so closing ends with panelHeight exactly at 0
+            ' and the next opening starts from zero.
+            panelHeight = panelHeight - 3.5
+            If panelHeight <= 0 Then
                 Timer1.Enabled = False
             End If
         End If
@@ -318,7 +319,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form starts in the closed state, which matches Panel2.Visible = False from the
         ' designer.
-        fas = True
+        shrinking = True
         Timer1.Enabled = False
         ' A Windows Forms timer cannot tick faster than the system timer resolution, so 1 ms means
         ' as fast as the timer allows.

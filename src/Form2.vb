@@ -2,9 +2,9 @@ Public Class Form2
 
 
     ''' <summary>
-    ''' fas picks the animation direction: False grows Panel2, True shrinks it.
+    ''' shrinking picks the animation direction: False grows Panel2, True shrinks it.
     ''' </summary>
-    Dim fas As Boolean
+    Dim shrinking As Boolean
     ''' <summary>
     ''' The page that WebBrowser1 was last sent to.
     ''' </summary>
@@ -251,43 +251,46 @@ Public Class Form2
 
     ''' <summary>
     ''' The panel is shown or hidden at once and the timer then moves its height. When closing, the
-    ''' panel is already hidden, so the shrink only brings i back down for the next opening.
+    ''' panel is already hidden, so the shrink only brings panelHeight back down for the next
+    ''' opening.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Panel2.Visible = False Then
-            fas = False
+            shrinking = False
             Panel2.Visible = True
             Timer1.Enabled = True
         Else
-            fas = True
+            shrinking = True
             Panel2.Visible = False
             Timer1.Enabled = True
         End If
 
     End Sub
     ''' <summary>
-    ''' i keeps its value between animations, so each one starts where the last one stopped.
+    ''' panelHeight keeps its value between animations, so each one starts where the last one
+    ''' stopped.
     ''' </summary>
-    Dim i As Integer
+    Dim panelHeight As Integer
 
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If fas = False Then
-            Panel2.Height = i
-            ' i is an Integer, so i + 3.5 is rounded to even on assignment (3.5 to 4, 7.5 to 8)
-            ' and the real step is 4. Opening sets heights 0 to 88 and stops with i = 92.
-            i = i + 3.5
-            If i >= 89 Then
+        If shrinking = False Then
+            Panel2.Height = panelHeight
+            ' panelHeight is an Integer, so panelHeight + 3.5 is rounded to even on assignment (3.5 to
+            ' 4, 7.5 to 8) and the real step is 4. Opening sets heights 0 to 88 and stops with
+            ' panelHeight = 92.
+            panelHeight = panelHeight + 3.5
+            If panelHeight >= 89 Then
                 Timer1.Enabled = False
 
 
             End If
-        ElseIf fas = True Then
-            Panel2.Height = i
+        ElseIf shrinking = True Then
+            Panel2.Height = panelHeight
             ' The same rounding applies going down: 92, 88 … 4, then 4 - 3.5 = 0.5 rounds to 0 and
             ' the timer stops with Height left at 4.
-            i = i - 3.5
-            If i <= 0 Then
+            panelHeight = panelHeight - 3.5
+            If panelHeight <= 0 Then
                 Timer1.Enabled = False
 
             End If

@@ -1,8 +1,8 @@
 Public Class MenuTests
     ''' <summary>
     ''' Both windows' menus: a click shows Panel2 and the timer grows it until it stops itself at
-    ''' 88 (the last height set before i passes 89); a second click hides it and the timer brings
-    ''' the height back down to 4, the last height set before i reaches 0.
+    ''' 88 (the last height set before panelHeight passes 89); a second click hides it and the timer
+    ''' brings the height back down to 4, the last height set before panelHeight reaches 0.
     ''' </summary>
     <Fact>
     Public Sub MenuButtonSlidesPanelOpenAndClosedInBothWindows()
